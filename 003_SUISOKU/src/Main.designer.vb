@@ -70,7 +70,7 @@ Partial Class Main
         '
         Me.lblCp.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.lblCp.BigCnt = CType(0, Long)
-        Me.lblCp.CalcMode = CPLabel.CPLabel.eCalcMode.CPCalcOnlyA
+        Me.lblCp.CalcMode = CPLabel.CPLabel.eCalcMode.Both
         Me.lblCp.Font = New System.Drawing.Font("Tahoma", 16.0!, System.Drawing.FontStyle.Bold)
         Me.lblCp.ForeColor = System.Drawing.Color.Red
         Me.lblCp.Location = New System.Drawing.Point(120, 23)
