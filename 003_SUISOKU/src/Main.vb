@@ -1,5 +1,9 @@
 Public Class Main
 
+    Private Sub Main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        MyVer.Text = My.Resources.MyVersion
+    End Sub
+
     Private Sub CalcKey1_CalcKeyChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalcKey1.CalcKeyChanged
         ' A key value of -1 clears only the count whose radio button is checked; the other two
         ' keep their digits.
