@@ -27,6 +27,18 @@ Public Class MainTests
     End Function
 
     <Fact>
+    Public Sub StartOpensMainOnBigRegTab()
+        Dim app As Object = Activator.CreateInstance(GetType(SUISOKU.Main).Assembly.GetType("SUISOKU.My.MyApplication"))
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
+        app.GetType().GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        Using form As Form = CType(app.GetType().GetProperty("MainForm", flags).GetValue(app), Form)
+            Assert.IsType(Of SUISOKU.Main)(form)
+            form.Show()
+            Assert.Equal("BIG REG", Find(Of TabControl)(form, "TabControl1").SelectedTab.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KeypadEntryAndEnterShowCombinedRate()
         Using form As SUISOKU.Main = ShowMain()
             Press(form, "Key1", "Key0", "Key0", "Key0", "SelBig", "Key1", "Key0", "SelReg", "Key4", "KeyE")
@@ -34,6 +46,41 @@ Public Class MainTests
             Assert.Equal("10", Text(form, "BigCnt"))
             Assert.Equal("4", Text(form, "RegCnt"))
             Assert.Equal("1/71", Text(form, "lblCp"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GuardsStopKeysAtTheLimits()
+        Using form As SUISOKU.Main = ShowMain()
+            Press(form, "Key9", "Key9", "Key9", "Key9", "Key1")
+            Press(form, "SelBig", "Key9", "Key9", "Key9", "Key1")
+            Press(form, "SelReg", "Key9", "Key9", "Key9", "Key1")
+            Assert.Equal("9999", Text(form, "TotalCnt"))
+            Assert.Equal("999", Text(form, "BigCnt"))
+            Assert.Equal("999", Text(form, "RegCnt"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesOnlyCheckedCountAndEnterStaysBlankWithoutBonus()
+        Using form As SUISOKU.Main = ShowMain()
+            Press(form, "Key1", "Key0", "Key0", "Key0", "SelBig", "Key1", "Key0", "SelReg", "Key4", "KeyE")
+            Press(form, "SelBig", "KeyC")
+            Assert.Equal("1000", Text(form, "TotalCnt"))
+            Assert.Equal("0", Text(form, "BigCnt"))
+            Assert.Equal("4", Text(form, "RegCnt"))
+            Assert.Equal("", Text(form, "lblCp"))
+            Press(form, "KeyE")
+            Assert.Equal("", Text(form, "lblCp"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub InfoTabShowsVersionResourceAndIcon()
+        Using form As SUISOKU.Main = ShowMain()
+            Dim resources As New Resources.ResourceManager("SUISOKU.Resources", GetType(SUISOKU.Main).Assembly)
+            Assert.Equal(resources.GetString("MyVersion"), Text(form, "MyVer"))
+            Assert.NotNull(Find(Of PictureBox)(form, "MyIcon").Image)
         End Using
     End Sub
 
