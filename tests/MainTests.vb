@@ -22,6 +22,8 @@ Public Class MainTests
         Next
     End Sub
 
+    Private Shared ReadOnly Total1000Big10Reg4ThenE As String() = {"Key1", "Key0", "Key0", "Key0", "SelBig", "Key1", "Key0", "SelReg", "Key4", "KeyE"}
+
     Private Shared Function Text(ByVal form As Form, ByVal name As String) As String
         Return Find(Of Control)(form, name).Text
     End Function
@@ -41,7 +43,7 @@ Public Class MainTests
     <Fact>
     Public Sub KeypadEntryAndEnterShowCombinedRate()
         Using form As SUISOKU.Main = ShowMain()
-            Press(form, "Key1", "Key0", "Key0", "Key0", "SelBig", "Key1", "Key0", "SelReg", "Key4", "KeyE")
+            Press(form, Total1000Big10Reg4ThenE)
             Assert.Equal("1000", Text(form, "TotalCnt"))
             Assert.Equal("10", Text(form, "BigCnt"))
             Assert.Equal("4", Text(form, "RegCnt"))
@@ -64,7 +66,7 @@ Public Class MainTests
     <Fact>
     Public Sub ClearEmptiesOnlyCheckedCountAndEnterStaysBlankWithoutBonus()
         Using form As SUISOKU.Main = ShowMain()
-            Press(form, "Key1", "Key0", "Key0", "Key0", "SelBig", "Key1", "Key0", "SelReg", "Key4", "KeyE")
+            Press(form, Total1000Big10Reg4ThenE)
             Press(form, "SelBig", "KeyC")
             Assert.Equal("1000", Text(form, "TotalCnt"))
             Assert.Equal("0", Text(form, "BigCnt"))
