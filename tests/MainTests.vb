@@ -14,11 +14,15 @@ Public Class MainTests
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
-    ''' <summary>Clicks a key or radio button by its protected OnClick, as a mouse click ends.</summary>
+    ''' <summary>Calls a control's protected event method, such as OnClick or OnMouseDown, as the mouse does.</summary>
+    Friend Shared Sub Raise(ByVal ctl As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ctl, New Object() {e})
+    End Sub
+
+    ''' <summary>Clicks keys and radio buttons by their protected OnClick, as a mouse click ends.</summary>
     Friend Shared Sub Press(ByVal form As Form, ByVal ParamArray names() As String)
         For Each name As String In names
-            Dim ctl As Control = Find(Of Control)(form, name)
-            ctl.GetType().GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(ctl, New Object() {EventArgs.Empty})
+            Raise(Find(Of Control)(form, name), "OnClick", EventArgs.Empty)
         Next
     End Sub
 
@@ -26,6 +30,10 @@ Public Class MainTests
 
     Private Shared Function Text(ByVal form As Form, ByVal name As String) As String
         Return Find(Of Control)(form, name).Text
+    End Function
+
+    Private Shared Function Counts(ByVal form As Form) As String()
+        Return New String() {Text(form, "TotalCnt"), Text(form, "BigCnt"), Text(form, "RegCnt")}
     End Function
 
     <Fact>
@@ -44,9 +52,7 @@ Public Class MainTests
     Public Sub KeypadEntryAndEnterShowCombinedRate()
         Using form As SUISOKU.Main = ShowMain()
             Press(form, Total1000Big10Reg4ThenE)
-            Assert.Equal("1000", Text(form, "TotalCnt"))
-            Assert.Equal("10", Text(form, "BigCnt"))
-            Assert.Equal("4", Text(form, "RegCnt"))
+            Assert.Equal(New String() {"1000", "10", "4"}, Counts(form))
             Assert.Equal("1/71", Text(form, "lblCp"))
         End Using
     End Sub
@@ -57,9 +63,7 @@ Public Class MainTests
             Press(form, "Key9", "Key9", "Key9", "Key9", "Key1")
             Press(form, "SelBig", "Key9", "Key9", "Key9", "Key1")
             Press(form, "SelReg", "Key9", "Key9", "Key9", "Key1")
-            Assert.Equal("9999", Text(form, "TotalCnt"))
-            Assert.Equal("999", Text(form, "BigCnt"))
-            Assert.Equal("999", Text(form, "RegCnt"))
+            Assert.Equal(New String() {"9999", "999", "999"}, Counts(form))
         End Using
     End Sub
 
@@ -68,9 +72,7 @@ Public Class MainTests
         Using form As SUISOKU.Main = ShowMain()
             Press(form, Total1000Big10Reg4ThenE)
             Press(form, "SelBig", "KeyC")
-            Assert.Equal("1000", Text(form, "TotalCnt"))
-            Assert.Equal("0", Text(form, "BigCnt"))
-            Assert.Equal("4", Text(form, "RegCnt"))
+            Assert.Equal(New String() {"1000", "0", "4"}, Counts(form))
             Assert.Equal("", Text(form, "lblCp"))
             Press(form, "KeyE")
             Assert.Equal("", Text(form, "lblCp"))

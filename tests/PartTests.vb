@@ -17,11 +17,10 @@ Public Class CalcKeyTests
         Using form As SUISOKU.Main = MainTests.ShowMain()
             Dim key As PictureBox = MainTests.Find(Of PictureBox)(form, "Key5")
             Dim pressed As PictureBox = MainTests.Find(Of PictureBox)(form, "Key5R")
-            Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
             Dim args As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
-            GetType(Control).GetMethod("OnMouseDown", flags).Invoke(key, New Object() {args})
+            MainTests.Raise(key, "OnMouseDown", args)
             Assert.True(pressed.Visible)
-            GetType(Control).GetMethod("OnMouseUp", flags).Invoke(key, New Object() {args})
+            MainTests.Raise(key, "OnMouseUp", args)
             Assert.False(pressed.Visible)
         End Using
     End Sub
