@@ -24,7 +24,7 @@ Public Class Main
             lblCp.Calc()
         Else
             If SelTotal.Checked Then
-                If Val(TotalCnt.Text) + CalcKey1.CalcKeyValue > 9999 Then Return
+                If Val(TotalCnt.Text & CalcKey1.CalcKeyText) > 9999 Then Return
                 ' A lone "0" is replaced rather than appended to, so pressing 5 shows "5", not
                 ' "05".
                 If TotalCnt.Text <> "0" Then
@@ -33,14 +33,14 @@ Public Class Main
                     TotalCnt.Text = CalcKey1.CalcKeyText
                 End If
             ElseIf SelBig.Checked Then
-                If Val(BigCnt.Text) + CalcKey1.CalcKeyValue > 999 Then Return
+                If Val(BigCnt.Text & CalcKey1.CalcKeyText) > 999 Then Return
                 If BigCnt.Text <> "0" Then
                     BigCnt.Text = BigCnt.Text & CalcKey1.CalcKeyText
                 Else
                     BigCnt.Text = CalcKey1.CalcKeyText
                 End If
             Else
-                If Val(RegCnt.Text) + CalcKey1.CalcKeyValue > 999 Then Return
+                If Val(RegCnt.Text & CalcKey1.CalcKeyText) > 999 Then Return
                 If RegCnt.Text <> "0" Then
                     RegCnt.Text = RegCnt.Text & CalcKey1.CalcKeyText
                 Else
