@@ -54,7 +54,7 @@ Public Class CPLabel
     End Property
 
     Public Sub Calc()
-        Dim WkBig As Double, WkReg As Double, WkX As Double, WkRet As Double
+        Dim WkBig As Double, WkReg As Double, WkSum As Double
         Me.Text = ""
         ' Both bonus counts must be nonzero even in Side mode, or the text stays blank.
         If _BigCnt = 0 Or _RegCnt = 0 Then Exit Sub
@@ -66,9 +66,8 @@ Public Class CPLabel
             WkReg = CInt(_TotalCnt / _RegCnt)
             ' Combined rate is the reciprocal of the summed rates, B*R/(B+R). With TotalCnt 1000,
             ' BigCnt 10 and RegCnt 4, this gives 100*250/350 = 71.4, shown as "1/71".
-            WkX = WkBig * WkReg
-            WkRet = WkBig + WkReg
-            If Not WkRet = 0 Then Me.Text = "1/" & Format(CInt(WkX / WkRet), "")
+            WkSum = WkBig + WkReg
+            If Not WkSum = 0 Then Me.Text = "1/" & Format(CInt(WkBig * WkReg / WkSum), "")
         End If
     End Sub
 
