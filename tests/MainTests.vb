@@ -1,4 +1,4 @@
-' Jobs 1 to 5: the form Main with its keypad CalcKey1 and its rate label lblCp.
+' The form Main with its keypad CalcKey1 and its rate label lblCp.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class MainTests

@@ -1,4 +1,4 @@
-' Job 6: the keypad CalcKey1 as Main holds it. Jobs 7 and 8: CPLabel's modes, rounding and clears.
+' The keypad CalcKey1 as Main holds it, and CPLabel's modes, rounding and clears.
 Public Class CalcKeyTests
 
     <Fact>
